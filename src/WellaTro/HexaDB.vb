@@ -23,22 +23,32 @@ Public Class HexaDB
         ' Cookies set by the reply are stored in this container, so passing the same container to
         ' later calls keeps the session.
         req.CookieContainer = cookies
-        Dim reqStream As Stream = req.GetRequestStream()
-        reqStream.Write(PostData, 0, PostData.Length)
+        Using reqStream As Stream = req.GetRequestStream()
+            reqStream.Write(PostData, 0, PostData.Length)
+        End Using
         ' GetResponse throws WebException on an error status code, so callers get an exception
         ' rather than the error body.
-        Dim objResponse As HttpWebResponse = req.GetResponse()
-        Dim reader As New StreamReader(objResponse.GetResponseStream())
-        reqStream.Close()
-        Return reader.ReadToEnd()
+        Try
+            Using objResponse As HttpWebResponse = req.GetResponse(), reader As New StreamReader(objResponse.GetResponseStream())
+                Return reader.ReadToEnd()
+            End Using
+        Catch ex As WebException When ex.Response IsNot Nothing
+            ex.Response.Close()
+            Throw
+        End Try
     End Function
     Private Function httpGET(ByVal URL As String, ByVal cookies As CookieContainer)
         Dim req As HttpWebRequest = WebRequest.Create(URL)
         req.Method = "GET"
         req.CookieContainer = cookies
-        Dim objResponse As HttpWebResponse = req.GetResponse()
-        Dim reader As New StreamReader(objResponse.GetResponseStream())
-        Return reader.ReadToEnd()
+        Try
+            Using objResponse As HttpWebResponse = req.GetResponse(), reader As New StreamReader(objResponse.GetResponseStream())
+                Return reader.ReadToEnd()
+            End Using
+        Catch ex As WebException When ex.Response IsNot Nothing
+            ex.Response.Close()
+            Throw
+        End Try
     End Function
 
 #End Region
