@@ -24,14 +24,17 @@ Public Class FreeLicenseTests
     End Sub
 
     ''' <summary>
-    ''' Points the proxy at a loopback port where nothing listens.
+    ''' A loopback port where nothing listens.
     ''' </summary>
-    Private Shared Sub UseDeadProxy()
+    Friend Shared Function FreePort() As Integer
         Dim probe As New TcpListener(IPAddress.Loopback, 0)
         probe.Start()
-        Dim port As Integer = CType(probe.LocalEndpoint, IPEndPoint).Port
+        FreePort = CType(probe.LocalEndpoint, IPEndPoint).Port
         probe.Stop()
-        UseProxy(port)
+    End Function
+
+    Private Shared Sub UseDeadProxy()
+        UseProxy(FreePort())
     End Sub
 
     Private Shared Function NewEmail() As String

@@ -1,4 +1,3 @@
-Imports System.Net.Sockets
 Imports System.Reflection
 Imports System.Threading.Tasks
 Imports JalvaVio.WellaTro
@@ -31,10 +30,7 @@ Public Class HexaDBTests
     ''' </summary>
     <Fact>
     Public Sub PostAndGetReleaseTheConnection()
-        Dim probe As New TcpListener(IPAddress.Loopback, 0)
-        probe.Start()
-        Dim url As String = "http://127.0.0.1:" & CType(probe.LocalEndpoint, IPEndPoint).Port & "/"
-        probe.Stop()
+        Dim url As String = "http://127.0.0.1:" & FreeLicenseTests.FreePort() & "/"
         Dim server As New HttpListener
         server.Prefixes.Add(url)
         server.Start()
