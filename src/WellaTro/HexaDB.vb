@@ -93,19 +93,19 @@ Public Class HexaDB
         ' strLogPath is joined with no separator, so it must be empty or end with a directory
         ' separator. FileMode.Append creates the file if it is missing.
         Dim fstream As New FileStream(strLogPath & oLogFile.Log_Path, FileMode.Append)
-        Dim str1 As New StreamWriter(fstream)
+        Dim writer As New StreamWriter(fstream)
         ' Err_Msg comes last, so a comma inside it spills into extra columns; everything after the
         ' third comma belongs to the message. The date column uses the machine's current culture
         ' format.
-        str1.WriteLine(oLogFile.DateTime & "," & oLogFile.Visitor_IP & "," & oLogFile.Log_Module & "," & oLogFile.Err_Msg)
-        str1.Close()
+        writer.WriteLine(oLogFile.DateTime & "," & oLogFile.Visitor_IP & "," & oLogFile.Log_Module & "," & oLogFile.Err_Msg)
+        writer.Close()
         fstream.Close()
     End Sub
     Public Sub HistoryLog(ByVal oLogFile As LookupClass.LOG_FILE)
         Dim fstream As New FileStream(strLogPath & oLogFile.Log_Path, FileMode.Append)
-        Dim str1 As New StreamWriter(fstream)
-        str1.WriteLine(oLogFile.DateTime & "," & oLogFile.Visitor_IP & "," & oLogFile.Search_Param)
-        str1.Close()
+        Dim writer As New StreamWriter(fstream)
+        writer.WriteLine(oLogFile.DateTime & "," & oLogFile.Visitor_IP & "," & oLogFile.Search_Param)
+        writer.Close()
         fstream.Close()
     End Sub
 
