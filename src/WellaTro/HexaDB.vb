@@ -3,7 +3,7 @@ Imports System.IO
 Imports System.Text
 Namespace WellaTro
 Public Class HexaDB
-    Dim strWorldPayTestMode As Boolean = True
+    Dim blnWorldPayTestMode As Boolean = True
     Dim strWorldPayCallBack As String = ""
 
     Dim strLogPath As String = ""
